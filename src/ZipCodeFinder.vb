@@ -81,7 +81,9 @@ Public Class ZipCodeFinder
 
             ZipDataUpdDate = fi.LastWriteTime
 
-            ' Code page 932 is Shift_JIS, so the file is read as Shift_JIS text.
+            ' Code page 932 is Shift_JIS, so the file is read as Shift_JIS text; .NET serves it
+            ' only through the code-pages provider.
+            System.Text.Encoding.RegisterProvider(System.Text.CodePagesEncodingProvider.Instance)
             Using sr As New StreamReader(filePath, System.Text.Encoding.GetEncoding(932))
 
                 While (Not sr.EndOfStream)
