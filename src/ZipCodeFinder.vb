@@ -75,6 +75,9 @@ Public Class ZipCodeFinder
 
         Try
 
+            ' Cleared first, so a load that fails midway leaves Find refusing to run rather than
+            ' searching the partial data.
+            mblnIsLoaded = False
             mdsZipCodeDataSetFull = New ZipCodeDataSet()
 
             Dim fi As New IO.FileInfo(filePath)
@@ -129,15 +132,14 @@ Public Class ZipCodeFinder
 
             Next
 
-            ' Set only after both tables are filled, so a failed first load leaves Find refusing
-            ' to run.
+            ' Set only after both tables are filled, so a failed load leaves Find refusing to run.
             mblnIsLoaded = True
 
         Catch ex As Exception
 
             ' Every failure, including a missing file, reaches the caller as
             ' ZipCodeFinderException.
-            Throw New ZipCodeFinderException(ex.Message, ex.InnerException)
+            Throw New ZipCodeFinderException(ex.Message, ex)
 
         End Try
 

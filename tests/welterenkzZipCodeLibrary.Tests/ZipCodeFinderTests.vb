@@ -73,11 +73,14 @@ Public Class ZipCodeFinderTests
     End Sub
 
     <Fact>
-    Public Sub Load_MissingFileThrowsZipCodeFinderException()
-        Dim finder As New ZipCodeFinder()
+    Public Sub Load_MissingFileThrowsZipCodeFinderExceptionAndLeavesFinderUnloaded()
+        ' 先に読み込みが成功していても、失敗した Load の後の Find は途中のデータを検索しない
+        Dim finder = LoadedFinder()
 
         Assert.Throws(Of ZipCodeFinderException)(Sub() finder.Load(IO.Path.Combine(AppContext.BaseDirectory, "NO_SUCH_FILE.CSV")))
         Assert.False(finder.IsLoaded)
+        Assert.Throws(Of ZipCodeFinderException)(
+            Function() finder.Find(ZipCodeFinder.enmFindTarget.ZipCode, "980", ZipCodeFinder.enmFuzzyType.Before))
     End Sub
 
     <Fact>
