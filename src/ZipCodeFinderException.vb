@@ -10,15 +10,15 @@ Option Strict On
 Public Class ZipCodeFinderException
     Inherits Exception
 
-    Public Sub New(ByVal messaege As String)
+    Public Sub New(ByVal message As String)
 
-        MyBase.New(messaege)
+        MyBase.New(message)
 
     End Sub
 
-    Public Sub New(ByVal messaege As String, ByVal innterException As Exception)
+    Public Sub New(ByVal message As String, ByVal innerException As Exception)
 
-        MyBase.New(messaege, innterException)
+        MyBase.New(message, innerException)
 
     End Sub
 
