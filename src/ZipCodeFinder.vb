@@ -205,18 +205,18 @@ Public Class ZipCodeFinder
     Public Function GetKenDataTable(ByVal blnBlankRow As Boolean, Optional ByVal strBlankKenName As String = "") As ZipCodeDataSet.KenDataTable
 
         ' Needs a prior Load; copied so the blank row never reaches the shared Ken table.
-        Dim measureKenDT As ZipCodeDataSet.KenDataTable = CType(mdsZipCodeDataSetFull.Ken.Copy, ZipCodeDataSet.KenDataTable)
+        Dim kenDataTable As ZipCodeDataSet.KenDataTable = CType(mdsZipCodeDataSetFull.Ken.Copy, ZipCodeDataSet.KenDataTable)
 
         If blnBlankRow Then
-            Dim kenRow As ZipCodeDataSet.KenRow = measureKenDT.NewKenRow
+            Dim kenRow As ZipCodeDataSet.KenRow = kenDataTable.NewKenRow
             ' Real codes start at 1, so -1 marks only the blank row.
             kenRow.都道府県コード = -1
             kenRow.都道府県名 = strBlankKenName
             kenRow.都道府県名カナ = ""
-            measureKenDT.Rows.InsertAt(kenRow, 0)
+            kenDataTable.Rows.InsertAt(kenRow, 0)
         End If
 
-        Return measureKenDT
+        Return kenDataTable
 
     End Function
 
